@@ -1,8 +1,583 @@
 Option Strict Off
 Option Explicit On
 
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("ZaldeRen"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class ZaldeRen
     Inherits Global.System.Data.DataSet
+    
+    Private tableaged_payable As aged_payableDataTable
+    
+    Private tableAged_Receivable As Aged_ReceivableDataTable
+    
+    Private tableCustomer As CustomerDataTable
+    
+    Private tableCustomer_Invoice As Customer_InvoiceDataTable
+    
+    Private tableCustomer_Order As Customer_OrderDataTable
+    
+    Private tableDriver As DriverDataTable
+    
+    Private tableDriver_Van As Driver_VanDataTable
+    
+    Private tableEmployees As EmployeesDataTable
+    
+    Private tableInventory As InventoryDataTable
+    
+    Private tableNovember_Total__Sales As November_Total__SalesDataTable
+    
+    Private tableOctober_Total_Sales As October_Total_SalesDataTable
+    
+    Private tablePayment As PaymentDataTable
+    
+    Private tablePayment_Details As Payment_DetailsDataTable
+    
+    Private tableProduct As ProductDataTable
+    
+    Private tablepurchases As purchasesDataTable
+    
+    Private tablepurchases_invoice As purchases_invoiceDataTable
+    
+    Private tablePurchases_Order_Cancel As Purchases_Order_CancelDataTable
+    
+    Private tableRaw_Materials_Order_History As Raw_Materials_Order_HistoryDataTable
+    
+    Private tableRaw_Materials_Wastage As Raw_Materials_WastageDataTable
+    
+    Private tableSeptember_Total_Sales As September_Total_SalesDataTable
+    
+    Private tableStock_Control As Stock_ControlDataTable
+    
+    Private tableThree_Months_Sales_Order As Three_Months_Sales_OrderDataTable
+    
+    Private tableTop_5_Best_Sellers_Amount As Top_5_Best_Sellers_AmountDataTable
+    
+    Private tableTop_5_Best_Sellers_Quantity As Top_5_Best_Sellers_QuantityDataTable
+    
+    Private tableTop_5_Customer_November As Top_5_Customer_NovemberDataTable
+    
+    Private tableTop_5_Customer_October As Top_5_Customer_OctoberDataTable
+    
+    Private tableTop_5_Customer_September As Top_5_Customer_SeptemberDataTable
+    
+    Private tableWIP As WIPDataTable
+    
+    Private tableCustomer_Invoice_Query As Customer_Invoice_QueryDataTable
+    
+    Private tableCustomer_Query As Customer_QueryDataTable
+    
+    Private relationCustomer_OrderCustomer_Invoice As Global.System.Data.DataRelation
+    
+    Private relationNovember_Total__SalesCustomer_Order As Global.System.Data.DataRelation
+    
+    Private relationSeptember_Total_SalesCustomer_Order As Global.System.Data.DataRelation
+    
+    Private relationCustomerSales_Order As Global.System.Data.DataRelation
+    
+    Private relationEmployeesSales_Order As Global.System.Data.DataRelation
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("aged payable")) Is Nothing) Then
+                MyBase.Tables.Add(New aged_payableDataTable(ds.Tables("aged payable")))
+            End If
+            If (Not (ds.Tables("Aged Receivable")) Is Nothing) Then
+                MyBase.Tables.Add(New Aged_ReceivableDataTable(ds.Tables("Aged Receivable")))
+            End If
+            If (Not (ds.Tables("Customer")) Is Nothing) Then
+                MyBase.Tables.Add(New CustomerDataTable(ds.Tables("Customer")))
+            End If
+            If (Not (ds.Tables("Customer Invoice")) Is Nothing) Then
+                MyBase.Tables.Add(New Customer_InvoiceDataTable(ds.Tables("Customer Invoice")))
+            End If
+            If (Not (ds.Tables("Customer Order")) Is Nothing) Then
+                MyBase.Tables.Add(New Customer_OrderDataTable(ds.Tables("Customer Order")))
+            End If
+            If (Not (ds.Tables("Driver")) Is Nothing) Then
+                MyBase.Tables.Add(New DriverDataTable(ds.Tables("Driver")))
+            End If
+            If (Not (ds.Tables("Driver Van")) Is Nothing) Then
+                MyBase.Tables.Add(New Driver_VanDataTable(ds.Tables("Driver Van")))
+            End If
+            If (Not (ds.Tables("Employees")) Is Nothing) Then
+                MyBase.Tables.Add(New EmployeesDataTable(ds.Tables("Employees")))
+            End If
+            If (Not (ds.Tables("Inventory")) Is Nothing) Then
+                MyBase.Tables.Add(New InventoryDataTable(ds.Tables("Inventory")))
+            End If
+            If (Not (ds.Tables("November Total  Sales")) Is Nothing) Then
+                MyBase.Tables.Add(New November_Total__SalesDataTable(ds.Tables("November Total  Sales")))
+            End If
+            If (Not (ds.Tables("October Total Sales")) Is Nothing) Then
+                MyBase.Tables.Add(New October_Total_SalesDataTable(ds.Tables("October Total Sales")))
+            End If
+            If (Not (ds.Tables("Payment")) Is Nothing) Then
+                MyBase.Tables.Add(New PaymentDataTable(ds.Tables("Payment")))
+            End If
+            If (Not (ds.Tables("Payment Details")) Is Nothing) Then
+                MyBase.Tables.Add(New Payment_DetailsDataTable(ds.Tables("Payment Details")))
+            End If
+            If (Not (ds.Tables("Product")) Is Nothing) Then
+                MyBase.Tables.Add(New ProductDataTable(ds.Tables("Product")))
+            End If
+            If (Not (ds.Tables("purchases")) Is Nothing) Then
+                MyBase.Tables.Add(New purchasesDataTable(ds.Tables("purchases")))
+            End If
+            If (Not (ds.Tables("purchases invoice")) Is Nothing) Then
+                MyBase.Tables.Add(New purchases_invoiceDataTable(ds.Tables("purchases invoice")))
+            End If
+            If (Not (ds.Tables("Purchases Order Cancel")) Is Nothing) Then
+                MyBase.Tables.Add(New Purchases_Order_CancelDataTable(ds.Tables("Purchases Order Cancel")))
+            End If
+            If (Not (ds.Tables("Raw Materials Order History")) Is Nothing) Then
+                MyBase.Tables.Add(New Raw_Materials_Order_HistoryDataTable(ds.Tables("Raw Materials Order History")))
+            End If
+            If (Not (ds.Tables("Raw Materials Wastage")) Is Nothing) Then
+                MyBase.Tables.Add(New Raw_Materials_WastageDataTable(ds.Tables("Raw Materials Wastage")))
+            End If
+            If (Not (ds.Tables("September Total Sales")) Is Nothing) Then
+                MyBase.Tables.Add(New September_Total_SalesDataTable(ds.Tables("September Total Sales")))
+            End If
+            If (Not (ds.Tables("Stock Control")) Is Nothing) Then
+                MyBase.Tables.Add(New Stock_ControlDataTable(ds.Tables("Stock Control")))
+            End If
+            If (Not (ds.Tables("Three Months Sales Order")) Is Nothing) Then
+                MyBase.Tables.Add(New Three_Months_Sales_OrderDataTable(ds.Tables("Three Months Sales Order")))
+            End If
+            If (Not (ds.Tables("Top 5 Best Sellers Amount")) Is Nothing) Then
+                MyBase.Tables.Add(New Top_5_Best_Sellers_AmountDataTable(ds.Tables("Top 5 Best Sellers Amount")))
+            End If
+            If (Not (ds.Tables("Top 5 Best Sellers Quantity")) Is Nothing) Then
+                MyBase.Tables.Add(New Top_5_Best_Sellers_QuantityDataTable(ds.Tables("Top 5 Best Sellers Quantity")))
+            End If
+            If (Not (ds.Tables("Top 5 Customer November")) Is Nothing) Then
+                MyBase.Tables.Add(New Top_5_Customer_NovemberDataTable(ds.Tables("Top 5 Customer November")))
+            End If
+            If (Not (ds.Tables("Top 5 Customer October")) Is Nothing) Then
+                MyBase.Tables.Add(New Top_5_Customer_OctoberDataTable(ds.Tables("Top 5 Customer October")))
+            End If
+            If (Not (ds.Tables("Top 5 Customer September")) Is Nothing) Then
+                MyBase.Tables.Add(New Top_5_Customer_SeptemberDataTable(ds.Tables("Top 5 Customer September")))
+            End If
+            If (Not (ds.Tables("WIP")) Is Nothing) Then
+                MyBase.Tables.Add(New WIPDataTable(ds.Tables("WIP")))
+            End If
+            If (Not (ds.Tables("Customer Invoice Query")) Is Nothing) Then
+                MyBase.Tables.Add(New Customer_Invoice_QueryDataTable(ds.Tables("Customer Invoice Query")))
+            End If
+            If (Not (ds.Tables("Customer Query")) Is Nothing) Then
+                MyBase.Tables.Add(New Customer_QueryDataTable(ds.Tables("Customer Query")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property aged_payable() As aged_payableDataTable
+        Get
+            Return Me.tableaged_payable
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Aged_Receivable() As Aged_ReceivableDataTable
+        Get
+            Return Me.tableAged_Receivable
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Customer() As CustomerDataTable
+        Get
+            Return Me.tableCustomer
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Customer_Invoice() As Customer_InvoiceDataTable
+        Get
+            Return Me.tableCustomer_Invoice
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Customer_Order() As Customer_OrderDataTable
+        Get
+            Return Me.tableCustomer_Order
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Driver() As DriverDataTable
+        Get
+            Return Me.tableDriver
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Driver_Van() As Driver_VanDataTable
+        Get
+            Return Me.tableDriver_Van
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Employees() As EmployeesDataTable
+        Get
+            Return Me.tableEmployees
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Inventory() As InventoryDataTable
+        Get
+            Return Me.tableInventory
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property November_Total__Sales() As November_Total__SalesDataTable
+        Get
+            Return Me.tableNovember_Total__Sales
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property October_Total_Sales() As October_Total_SalesDataTable
+        Get
+            Return Me.tableOctober_Total_Sales
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Payment() As PaymentDataTable
+        Get
+            Return Me.tablePayment
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Payment_Details() As Payment_DetailsDataTable
+        Get
+            Return Me.tablePayment_Details
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Product() As ProductDataTable
+        Get
+            Return Me.tableProduct
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property purchases() As purchasesDataTable
+        Get
+            Return Me.tablepurchases
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property purchases_invoice() As purchases_invoiceDataTable
+        Get
+            Return Me.tablepurchases_invoice
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Purchases_Order_Cancel() As Purchases_Order_CancelDataTable
+        Get
+            Return Me.tablePurchases_Order_Cancel
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Raw_Materials_Order_History() As Raw_Materials_Order_HistoryDataTable
+        Get
+            Return Me.tableRaw_Materials_Order_History
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Raw_Materials_Wastage() As Raw_Materials_WastageDataTable
+        Get
+            Return Me.tableRaw_Materials_Wastage
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property September_Total_Sales() As September_Total_SalesDataTable
+        Get
+            Return Me.tableSeptember_Total_Sales
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Stock_Control() As Stock_ControlDataTable
+        Get
+            Return Me.tableStock_Control
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Three_Months_Sales_Order() As Three_Months_Sales_OrderDataTable
+        Get
+            Return Me.tableThree_Months_Sales_Order
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Top_5_Best_Sellers_Amount() As Top_5_Best_Sellers_AmountDataTable
+        Get
+            Return Me.tableTop_5_Best_Sellers_Amount
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Top_5_Best_Sellers_Quantity() As Top_5_Best_Sellers_QuantityDataTable
+        Get
+            Return Me.tableTop_5_Best_Sellers_Quantity
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Top_5_Customer_November() As Top_5_Customer_NovemberDataTable
+        Get
+            Return Me.tableTop_5_Customer_November
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Top_5_Customer_October() As Top_5_Customer_OctoberDataTable
+        Get
+            Return Me.tableTop_5_Customer_October
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Top_5_Customer_September() As Top_5_Customer_SeptemberDataTable
+        Get
+            Return Me.tableTop_5_Customer_September
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property WIP() As WIPDataTable
+        Get
+            Return Me.tableWIP
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Customer_Invoice_Query() As Customer_Invoice_QueryDataTable
+        Get
+            Return Me.tableCustomer_Invoice_Query
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Customer_Query() As Customer_QueryDataTable
+        Get
+            Return Me.tableCustomer_Query
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As ZaldeRen = CType(MyBase.Clone,ZaldeRen)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -587,5 +1162,139 @@ Partial Public Class ZaldeRen
             Me.InitVars
         End If
     End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As ZaldeRen = New ZaldeRen()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub aged_payableRowChangeEventHandler(ByVal sender As Object, ByVal e As aged_payableRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Aged_ReceivableRowChangeEventHandler(ByVal sender As Object, ByVal e As Aged_ReceivableRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub CustomerRowChangeEventHandler(ByVal sender As Object, ByVal e As CustomerRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Customer_InvoiceRowChangeEventHandler(ByVal sender As Object, ByVal e As Customer_InvoiceRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Customer_OrderRowChangeEventHandler(ByVal sender As Object, ByVal e As Customer_OrderRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub DriverRowChangeEventHandler(ByVal sender As Object, ByVal e As DriverRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Driver_VanRowChangeEventHandler(ByVal sender As Object, ByVal e As Driver_VanRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub EmployeesRowChangeEventHandler(ByVal sender As Object, ByVal e As EmployeesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub InventoryRowChangeEventHandler(ByVal sender As Object, ByVal e As InventoryRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub November_Total__SalesRowChangeEventHandler(ByVal sender As Object, ByVal e As November_Total__SalesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub October_Total_SalesRowChangeEventHandler(ByVal sender As Object, ByVal e As October_Total_SalesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub PaymentRowChangeEventHandler(ByVal sender As Object, ByVal e As PaymentRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Payment_DetailsRowChangeEventHandler(ByVal sender As Object, ByVal e As Payment_DetailsRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub ProductRowChangeEventHandler(ByVal sender As Object, ByVal e As ProductRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Purchases_Order_CancelRowChangeEventHandler(ByVal sender As Object, ByVal e As Purchases_Order_CancelRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Raw_Materials_Order_HistoryRowChangeEventHandler(ByVal sender As Object, ByVal e As Raw_Materials_Order_HistoryRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Raw_Materials_WastageRowChangeEventHandler(ByVal sender As Object, ByVal e As Raw_Materials_WastageRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub September_Total_SalesRowChangeEventHandler(ByVal sender As Object, ByVal e As September_Total_SalesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Stock_ControlRowChangeEventHandler(ByVal sender As Object, ByVal e As Stock_ControlRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Three_Months_Sales_OrderRowChangeEventHandler(ByVal sender As Object, ByVal e As Three_Months_Sales_OrderRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Top_5_Best_Sellers_AmountRowChangeEventHandler(ByVal sender As Object, ByVal e As Top_5_Best_Sellers_AmountRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Top_5_Best_Sellers_QuantityRowChangeEventHandler(ByVal sender As Object, ByVal e As Top_5_Best_Sellers_QuantityRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Top_5_Customer_NovemberRowChangeEventHandler(ByVal sender As Object, ByVal e As Top_5_Customer_NovemberRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Top_5_Customer_OctoberRowChangeEventHandler(ByVal sender As Object, ByVal e As Top_5_Customer_OctoberRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Top_5_Customer_SeptemberRowChangeEventHandler(ByVal sender As Object, ByVal e As Top_5_Customer_SeptemberRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub WIPRowChangeEventHandler(ByVal sender As Object, ByVal e As WIPRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Customer_Invoice_QueryRowChangeEventHandler(ByVal sender As Object, ByVal e As Customer_Invoice_QueryRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Customer_QueryRowChangeEventHandler(ByVal sender As Object, ByVal e As Customer_QueryRowChangeEvent)
     
 End Class
