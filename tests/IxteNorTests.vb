@@ -115,7 +115,6 @@ Public Class IxteNorTests
     Public Sub Binary_RoundTrips()
         Dim ds = Filled()
         TypedDataSetChecks.AssertBinaryRoundTrips(ds, "OrderDetails")
-        ds.RemotingFormat = SerializationFormat.Xml
         Dim back = TypedDataSetChecks.BinaryRoundTrip(ds)
         Assert.Equal("ann@example.com", back.Customer.FindByCust_ID(1).Cust_Email)
         Assert.Same(back.Customer(0), back.Order(0).CustomerRow)

@@ -117,7 +117,8 @@ Public Module TypedDataSetChecks
     End Sub
 
     '''<summary>Binary round trips of the DataSet keep typed tables and rows: XML remoting in both schema modes, binary remoting
-    '''without the schema (Mono cannot write a MaxLength restriction in binary remoting), and a typed table alone in both formats.</summary>
+    '''without the schema (Mono cannot write a MaxLength restriction in binary remoting), and each typed table alone;
+    '''tableName names a table without MaxLength columns, which goes alone in binary remoting too.</summary>
     Public Sub AssertBinaryRoundTrips(Of T As DataSet)(ds As T, tableName As String)
         Dim ways = {Tuple.Create(SchemaSerializationMode.IncludeSchema, SerializationFormat.Xml),
                     Tuple.Create(SchemaSerializationMode.ExcludeSchema, SerializationFormat.Xml),
@@ -132,10 +133,16 @@ Public Module TypedDataSetChecks
                 Assert.Equal(table.Rows.Count, back.Tables(table.TableName).Rows.Count)
             Next
             AssertTableProperties(back)
-            Dim alone = BinaryRoundTrip(ds.Tables(tableName))
-            Assert.IsType(ds.Tables(tableName).GetType(), alone)
-            Assert.Equal(ds.Tables(tableName).Rows.Count, alone.Rows.Count)
         Next
+        ds.RemotingFormat = SerializationFormat.Xml
+        For Each table As DataTable In ds.Tables
+            Dim alone = BinaryRoundTrip(table)
+            Assert.IsType(table.GetType(), alone)
+            Assert.Equal(table.Rows.Count, alone.Rows.Count)
+        Next
+        ds.RemotingFormat = SerializationFormat.Binary
+        Assert.Equal(ds.Tables(tableName).Rows.Count, BinaryRoundTrip(ds.Tables(tableName)).Rows.Count)
+        ds.RemotingFormat = SerializationFormat.Xml
     End Sub
 
     '''<summary>Clone and Copy keep the typed tables, the relations and the schema serialization mode.</summary>
